@@ -1,0 +1,35 @@
+Public Class frmMenu
+
+    Public Shared Sub Main()
+        Application.Run(New frmMenu())
+    End Sub
+
+    Public Sub New()
+        MyBase.New()
+
+        'この呼び出しは Windows フォーム デザイナで必要です。
+        InitializeComponent()
+
+        'InitializeComponent() 呼び出しの後で初期化を追加します
+
+    End Sub
+
+    Private Sub frmMenu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+    End Sub
+
+    ''' <summary>
+    ''' Serves both the menu item and the button.
+    ''' </summary>
+    Private Sub mniLogin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mniLogin.Click, btnLogIn.Click
+        Dim objfrmLogin As New frmLogin
+        objfrmLogin.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' End stops the process at once, without FormClosing events or Dispose.
+    ''' </summary>
+    Private Sub mniQuit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mniQuit.Click, btnQuit.Click
+        End
+    End Sub
+End Class
