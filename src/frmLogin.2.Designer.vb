@@ -1,16 +1,6 @@
 Partial Class frmLogin
     Inherits System.Windows.Forms.Form
 
-    'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
-    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
-        If disposing Then
-            If Not (components Is Nothing) Then
-                components.Dispose()
-            End If
-        End If
-        MyBase.Dispose(disposing)
-    End Sub
-
     'Windows フォーム デザイナで必要です。
 
     Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider

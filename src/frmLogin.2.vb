@@ -5,17 +5,7 @@ Option Explicit On
 ''' Two-step sign-in. The password box and the OK button start hidden and are shown one step at a
 ''' time. The quit button returns Cancel without validating.
 ''' </summary>
-Public Class frmLogin
-
-    Public Sub New()
-        MyBase.New()
-
-        'この呼び出しは、Windows フォーム デザイナで必要です。
-        InitializeComponent()
-
-        'InitializeComponent() 呼び出しの後で初期化を追加します。
-
-    End Sub
+Partial Public Class frmLogin
 
 #Region "変数"
 

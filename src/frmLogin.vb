@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Shown modally by frmMenu, which ignores the dialog result it returns.
 ''' </summary>
-Public Class frmLogin
+Partial Public Class frmLogin
 
     Public Sub New()
         MyBase.New()
@@ -10,10 +10,6 @@ Public Class frmLogin
         InitializeComponent()
 
         'InitializeComponent() 呼び出しの後で初期化を追加します
-
-    End Sub
-
-    Private Sub frmLogin_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 

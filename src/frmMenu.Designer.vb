@@ -44,7 +44,7 @@ Partial Public Class frmMenu
     'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。
     'Windows フォーム デザイナを使用して変更できます。  
     'コード エディタを使って変更しないでください。
-    Private Sub InitializeComponent()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.MainMenu1 = New System.Windows.Forms.MainMenu
         Me.mnuLogin = New System.Windows.Forms.MenuItem
         Me.mniLogin = New System.Windows.Forms.MenuItem

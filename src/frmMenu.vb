@@ -1,4 +1,4 @@
-Public Class frmMenu
+Partial Public Class frmMenu
 
     Public Shared Sub Main()
         Application.Run(New frmMenu())
@@ -19,11 +19,12 @@ Public Class frmMenu
     End Sub
 
     ''' <summary>
-    ''' Serves both the menu item and the button.
+    ''' One handler serves both the menu item and the login button, so both behave alike.
     ''' </summary>
     Private Sub mniLogin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mniLogin.Click, btnLogIn.Click
-        Dim objfrmLogin As New frmLogin
-        objfrmLogin.ShowDialog()
+        Dim loLogin As New frmLogin
+        If loLogin.ShowDialog() = DialogResult.OK Then
+        End If
     End Sub
 
     ''' <summary>
