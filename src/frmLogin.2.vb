@@ -71,7 +71,7 @@ Partial Public Class frmLogin
     'Sub Name       : tctUserからフォーカスが外れたとき
     'Description    : パスワードの入力に移動する
     '========================================================================================
-    Private Sub txtUser_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtUser.Leave
+    Private Sub txtUser_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtUser.LostFocus
         ' The password box is cleared every time the name box is left, so a password typed for an
         ' earlier name is thrown away.
         With txtPassword
@@ -121,7 +121,7 @@ Partial Public Class frmLogin
     'Sub Name       : txtPasswordからフォーカスが外れたら?
     'Description    : OKボタンを表示してフォーカスを移す
     '========================================================================================
-    Private Sub txtPassword_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPassword.Leave
+    Private Sub txtPassword_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPassword.LostFocus
         ' btnOK is already the AcceptButton, so Enter only confirms once it is shown.
         With btnOK
             .Visible = True
