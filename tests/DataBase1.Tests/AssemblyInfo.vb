@@ -1,0 +1,2 @@
+' The tests share one display and the global gstrUser, so they run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
