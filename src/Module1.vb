@@ -1,9 +1,10 @@
 Module Module1
 
     ''' <summary>
-    ''' Const values are compiled into each caller, so changing it needs a rebuild.
+    ''' The Password setting of the program's .config file (App.config), so it is not in the
+    ''' assembly and changing it needs no rebuild. Nothing when the setting is missing.
     ''' </summary>
-    Public Const gcstrPassword As String = "dotnet"
+    Public ReadOnly gcstrPassword As String = Configuration.ConfigurationManager.AppSettings("Password")
 
     Public gstrUser As String
 End Module

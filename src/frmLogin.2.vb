@@ -101,9 +101,10 @@ Partial Public Class frmLogin
     '========================================================================================
     Private Sub txtPassword_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtPassword.Validating
 
-        ' Only the exact literal passes, and an empty box fails, so focus stays here until it
-        ' matches. Quitting still works because btnQuit has CausesValidation set to False.
-        If Me.txtPassword.Text <> "dotnet" Then
+        ' Only the exact password setting passes, and an empty box or a missing setting fails, so
+        ' focus stays here until it matches. Quitting still works because btnQuit has
+        ' CausesValidation set to False.
+        If Not String.Equals(Me.txtPassword.Text, gcstrPassword) Then
             ' エラーメッセージを出力
             ErrorProvider1.SetError(txtPassword, mcstrMSGMIssWord)
             With txtPassword

@@ -61,7 +61,7 @@ Public Class LoginTests
                 PressTab(l)
                 Assert.Same(l.txtPassword, l.ActiveControl)
                 Assert.Equal("パスワードを入力してください", l.lblMSG.Text)
-                l.txtPassword.Text = "dotnet"
+                l.txtPassword.Text = "sesame"
                 PressTab(l)
                 Assert.Equal("tanaka", gstrUser)
                 Assert.True(l.btnOK.Visible)
