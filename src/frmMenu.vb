@@ -22,9 +22,10 @@ Partial Public Class frmMenu
     ''' One handler serves both the menu item and the login button, so both behave alike.
     ''' </summary>
     Private Sub mniLogin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mniLogin.Click, btnLogIn.Click
-        Dim loLogin As New frmLogin
-        If loLogin.ShowDialog() = DialogResult.OK Then
-        End If
+        Using loLogin As New frmLogin
+            If loLogin.ShowDialog() = DialogResult.OK Then
+            End If
+        End Using
     End Sub
 
     ''' <summary>
