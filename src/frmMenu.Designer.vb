@@ -115,7 +115,7 @@ Partial Public Class frmMenu
         'mniEdit
         '
         Me.mniEdit.Index = 1
-        Me.mniEdit.Text = "訂正(&N)"
+        Me.mniEdit.Text = "訂正(&E)"
         '
         'mniDelete
         '
