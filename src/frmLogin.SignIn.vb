@@ -68,7 +68,7 @@ Partial Public Class frmLogin
     End Sub
 
     '========================================================================================
-    'Sub Name       : tctUserからフォーカスが外れたとき
+    'Sub Name       : txtUserからフォーカスが外れたとき
     'Description    : パスワードの入力に移動する
     '========================================================================================
     Private Sub txtUser_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtUser.LostFocus
